@@ -1,0 +1,153 @@
+using Microsoft.VisualBasic;
+using Microsoft.VisualBasic.CompilerServices;
+using System;
+using System.Collections.Generic;
+using System.Diagnostics;
+using System.Runtime.CompilerServices;
+using System.Windows.Forms;
+namespace WindowsApplication1
+{
+	public partial class Form1
+	{
+	private static List<WeakReference> __ENCList = new List<WeakReference>();
+	[DebuggerNonUserCode()]
+	private static void __ENCAddToList(object value)
+	{
+		System.Collections.Generic.List<System.WeakReference> obj = __ENCList;
+		int num = default(int);
+		lock (obj)
+		{
+			// Compacts only when the list is full. Live references keep their order, and capacity
+			// is trimmed to the live count.
+			if (__ENCList.Count == __ENCList.Capacity)
+			{
+				num = 0;
+				int num2 = 0;
+				int num3 = __ENCList.Count - 1;
+				int num4 = num2;
+				while (num4 <= num3)
+				{
+					WeakReference weakReference = __ENCList[num4];
+					if (weakReference.IsAlive)
+					{
+						if (num4 != num)
+						{
+							__ENCList[num] = __ENCList[num4];
+						}
+						num++;
+					}
+					checked { num4++; }
+				}
+				__ENCList.RemoveRange(num, __ENCList.Count - num);
+				__ENCList.Capacity = __ENCList.Count;
+			}
+			__ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));
+		}
+	}
+		/// <summary>
+		/// Matches the enabled text box to whichever radio button starts checked.
+		/// </summary>
+		private void Form1_Load(object sender, EventArgs e)
+		{
+			if (RadioButton1.Checked)
+			{
+				TextBox1.Enabled = true;
+				TextBox2.Enabled = false;
+			}
+			if (RadioButton2.Checked)
+			{
+				TextBox1.Enabled = false;
+				TextBox2.Enabled = true;
+			}
+		}
+
+		private static bool IsSafeArgument(string value)
+		{
+			if (string.IsNullOrEmpty(value))
+			{
+				return true;
+			}
+			foreach (char c in value)
+			{
+				if (!char.IsLetterOrDigit(c) && c != ':' && c != '.')
+				{
+					return false;
+				}
+			}
+			return true;
+		}
+
+		private void Button1_Click(object sender, EventArgs e)
+		{
+			string text = "cmd /k c:\\ext\\rsh.exe ";
+			string text3 = " -l root ";
+			string text5 = "vnc ";
+			string text6 = "x11vnc -auth /var/lib/gdm/:";
+			string text7 = ".Xauth -display :";
+			string text8 = TextBox1.Text;
+			string text9 = TextBox2.Text;
+			string text10 = "192.168.0.84";
+			// Both values are pasted into a shell command line, so anything other than letters,
+			// digits, ':' and '.' aborts the click silently. Empty input passes.
+			if (!IsSafeArgument(text8) || !IsSafeArgument(text9))
+			{
+				return;
+			}
+			// An empty display field selects the hardware-address path, even if that field is
+			// empty too.
+			if (Operators.CompareString(text8, "", false) == 0)
+			{
+				Interaction.Shell(text + text10 + text3 + text5 + text9, AppWinStyle.MinimizedFocus, false, -1);
+				
+                // A busy count used as the delay before starting the viewer. It runs about a
+                // billion increments and stops at 1000000001, well under int.MaxValue, so the
+                // checked add never overflows.
+                int num = 1;
+				do
+				{
+					num = checked(num + 1);
+				}
+				while (num <= 1000000000);
+				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe 192.168.0.84", AppWinStyle.MinimizedFocus, false, -1);
+			}
+			else
+			{
+				// The display number goes in twice. For "3" this builds "/var/lib/gdm/:3.Xauth
+				// -display :3".
+				Interaction.Shell(string.Concat(new string[]
+				{
+					text,
+					text10,
+					text3,
+					text6,
+					text8,
+					text7,
+                    text8
+				}), AppWinStyle.Hide, false, -1);
+				int num2 = 1;
+				do
+				{
+					num2 = checked(num2 + 1);
+				}
+				while (num2 <= 1000000000);
+				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe 192.168.0.84", AppWinStyle.MinimizedFocus, false, -1);
+			}
+		}
+
+		private void RadioButton2_CheckedChanged(object sender, EventArgs e)
+		{
+			TextBox1.Text = "";
+			// Prefills the start of the address for the user to complete.
+			TextBox2.Text = "0003ba";
+			TextBox1.Enabled = false;
+			TextBox2.Enabled = true;
+		}
+
+		private void RadioButton1_CheckedChanged(object sender, EventArgs e)
+		{
+			TextBox2.Text = "";
+			TextBox1.Enabled = true;
+			TextBox2.Enabled = false;
+		}
+	}
+}

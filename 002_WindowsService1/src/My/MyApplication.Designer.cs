@@ -1,0 +1,16 @@
+using System.CodeDom.Compiler;
+using System.ComponentModel;
+using System.Diagnostics;
+
+namespace WindowsService1.My
+{
+    [GeneratedCode("MyTemplate", "8.0.0.0")]
+    [EditorBrowsable(EditorBrowsableState.Never)]
+    internal class MyApplication : Microsoft.VisualBasic.ApplicationServices.ConsoleApplicationBase
+    {
+        [DebuggerNonUserCode]
+        public MyApplication()
+        {
+        }
+    }
+}

@@ -1,0 +1,83 @@
+using System;
+using System.ComponentModel;
+using System.Diagnostics;
+using System.Net;
+using System.ServiceProcess;
+using System.Threading;
+
+namespace WindowsService1
+{
+    // IP Gyűjtögató, fájlba ír.
+    [Microsoft.VisualBasic.CompilerServices.DesignerGenerated]
+    public class Service1 : ServiceBase
+    {
+        private IContainer components;
+
+        public static IPHostEntry h = Dns.GetHostByName(Dns.GetHostName());
+
+        [DebuggerNonUserCode]
+        public Service1()
+        {
+            this.InitializeComponent();
+        }
+
+        [DebuggerNonUserCode]
+        protected override void Dispose(bool disposing)
+        {
+            try
+            {
+                if (disposing && components != null)
+                    components.Dispose();
+            }
+            finally
+            {
+                base.Dispose(disposing);
+            }
+        }
+
+        [DebuggerNonUserCode]
+        [MTAThread]
+        public static void Main()
+        {
+            ServiceBase[] servicesToRun = new ServiceBase[] { new Service1() };
+            ServiceBase.Run(servicesToRun);
+        }
+
+        // The following procedure is required by the Component Designer.
+        [DebuggerStepThrough]
+        private void InitializeComponent()
+        {
+            components = new System.ComponentModel.Container();
+            this.ServiceName = "Service1";
+        }
+
+        protected override void OnStart(string[] args)
+        {
+            Thread t = new Thread(TaskLoop);
+            t.Start();
+        }
+
+        public static void TaskLoop()
+        {
+            while (true)
+            {
+                ScheduledTask();
+                Thread.Sleep(TimeSpan.FromSeconds(20));
+            }
+        }
+
+        public static void ScheduledTask()
+        {
+            string myAddress, myName, myOS, myMerged;
+            myOS = Environment.OSVersion.Version.ToString();
+            myAddress = h.AddressList.GetValue(0).ToString() + "\t";
+            myName = myOS + "\r\n";
+            myMerged = myAddress + myName;
+            Microsoft.VisualBasic.FileIO.FileSystem.WriteAllText("e:\\0\\ip.txt", myMerged, true);
+        }
+
+        protected override void OnStop()
+        {
+        }
+    }
+}

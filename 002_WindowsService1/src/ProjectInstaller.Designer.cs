@@ -104,7 +104,7 @@ namespace WindowsService1
 		[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
 		private void ServiceProcessInstaller1_AfterInstall(object sender, InstallEventArgs e)
 		{
-			ServiceInstaller installer = null;
+			ServiceInstaller installer = ServiceInstaller1;
 			ServiceStartMode startMode = installer.StartType;
 			installer.StartType = startMode;
 			Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();

@@ -86,7 +86,7 @@ namespace WindowsApplication1
 			string text7 = ".Xauth -display :";
 			string text8 = TextBox1.Text;
 			string text9 = TextBox2.Text;
-			string text10 = "192.168.0.84";
+			string text10 = My.MySettingsProperty.Settings.Server;
 			// Both values are pasted into a shell command line, so anything other than letters,
 			// digits, ':' and '.' aborts the click silently. Empty input passes.
 			if (!IsSafeArgument(text8) || !IsSafeArgument(text9))
@@ -108,7 +108,7 @@ namespace WindowsApplication1
 					num = checked(num + 1);
 				}
 				while (num <= 1000000000);
-				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe 192.168.0.84", AppWinStyle.MinimizedFocus, false, -1);
+				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe " + text10, AppWinStyle.MinimizedFocus, false, -1);
 			}
 			else
 			{
@@ -130,7 +130,7 @@ namespace WindowsApplication1
 					num2 = checked(num2 + 1);
 				}
 				while (num2 <= 1000000000);
-				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe 192.168.0.84", AppWinStyle.MinimizedFocus, false, -1);
+				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe " + text10, AppWinStyle.MinimizedFocus, false, -1);
 			}
 		}
 

@@ -61,5 +61,14 @@ namespace WindowsApplication1.My
 		}
 
 		private static MySettings defaultInstance = (MySettings)SettingsBase.Synchronized(new MySettings());
+
+		[ApplicationScopedSetting, DebuggerNonUserCode, DefaultSettingValue("192.168.0.84")]
+		public string Server
+		{
+			get
+			{
+				return Conversions.ToString(this["Server"]);
+			}
+		}
 	}
 }

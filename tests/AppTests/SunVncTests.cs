@@ -50,7 +50,7 @@ public class SunVncTests : IDisposable
     // The stand-ins run on their own: waits until they have written the lines it expects.
     private string[] LogLines(int count)
     {
-        for (int i = 0; i < 100 && (!File.Exists(log) || File.ReadAllLines(log).Length < count); i++)
+        for (int i = 0; i < 50 && (!File.Exists(log) || File.ReadAllLines(log).Length < count); i++)
         {
             Thread.Sleep(100);
         }

@@ -107,7 +107,6 @@ namespace WindowsService1
 			ServiceInstaller installer = ServiceInstaller1;
 			ServiceStartMode startMode = installer.StartType;
 			installer.StartType = startMode;
-			Microsoft.VisualBasic.CompilerServices.ProjectData.EndApp();
 		}
 	}
 }

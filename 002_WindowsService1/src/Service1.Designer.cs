@@ -15,6 +15,8 @@ namespace WindowsService1
 
         public static IPHostEntry h = Dns.GetHostByName(Dns.GetHostName());
 
+        private static readonly ManualResetEvent stopping = new ManualResetEvent(false);
+
         [DebuggerNonUserCode]
         public Service1()
         {
@@ -62,7 +64,8 @@ namespace WindowsService1
             while (true)
             {
                 ScheduledTask();
-                Thread.Sleep(TimeSpan.FromSeconds(20));
+                if (stopping.WaitOne(TimeSpan.FromSeconds(20)))
+                    return;
             }
         }
 
@@ -78,6 +81,7 @@ namespace WindowsService1
 
         protected override void OnStop()
         {
+            stopping.Set();
         }
     }
 }

@@ -191,13 +191,13 @@ Public Class Form1
             lSingleItem.SubItems.Add(CPU)
 
             colSwbemObjectSet = objSWbemServices.ExecQuery("Select * From Win32_PhysicalMemory")
-            lSingleItem = ListView1.Items.Add("Memória:")
             For Each objitem In colSwbemObjectSet
+                lSingleItem = ListView1.Items.Add("Memória:")
                 On Error Resume Next
                 ' 2147483648 / 1048576 = 2048, + 1 = 2049, shown as "2049 MB".
-                MemSize = Strings.Left((objitem.Capacity / 1048576) + 1, 4) & " MB"
+                MemSize = Int((objitem.Capacity / 1048576) + 1) & " MB"
                 MemType = objitem.BankLabel
-                MemSpeed = objitem.TotalWidth
+                MemSpeed = objitem.Speed
                 lSingleItem.SubItems.Add(MemType & ": " & MemSize & "  " & MemSpeed)
             Next
 
@@ -235,9 +235,9 @@ Public Class Form1
         End If
         ' Shares and mapped connections are listed for every selected node, including the root
         ' node.
-        lSingleItem = ListView1.Items.Add("Megosztások:")
         colSwbemObjectSet = objSWbemServices.ExecQuery("Select * From Win32_share")
         For Each objitem In colSwbemObjectSet
+            lSingleItem = ListView1.Items.Add("Megosztások:")
             SharenName = objitem.caption
             SharenPath = objitem.path
             lSingleItem.SubItems.Add("Megosztási név: " & SharenName & "   Helye:" & SharenPath)

@@ -51,7 +51,8 @@ Public Class Form1Tests
             "MS Office:|Office 14, OfficeProPlus-KMS_Client edition",
             "",
             "CPU:|Intel(R)Core(TM)2DuoCPUE6750@2.66GHz   2.66 Ghz",
-            "Memória:|BANK 0: 2049 MB  64|BANK 1: 1025 MB  64",
+            "Memória:|BANK 0: 2049 MB  667",
+            "Memória:|BANK 1: 1025 MB  667",
             "HDD:|38.2 GB",
             "FDD:|Van",
             "CD/DVD:|HL-DT-ST DVD-RAM GH22NS30",
@@ -66,7 +67,8 @@ Public Class Form1Tests
             "    Port:|XPSPort:",
             "    Megoszt.név:|Nincs megosztva",
             "",
-            "Megosztások:|Megosztási név: Default share   Helye:C:\|Megosztási név: Leltar   Helye:D:\Leltar",
+            "Megosztások:|Megosztási név: Default share   Helye:C:\",
+            "Megosztások:|Megosztási név: Leltar   Helye:D:\Leltar",
             "",
             "Felcsatolások:|\\fileserver\public"}, Rows())
     End Sub
@@ -86,7 +88,8 @@ Public Class Form1Tests
     Public Sub RootNodeListsOnlySharesAndConnections()
         form.TreeView1.SelectedNode = Connect("pc01")
         Assert.Equal({
-            "Megosztások:|Megosztási név: Default share   Helye:C:\|Megosztási név: Leltar   Helye:D:\Leltar",
+            "Megosztások:|Megosztási név: Default share   Helye:C:\",
+            "Megosztások:|Megosztási név: Leltar   Helye:D:\Leltar",
             "",
             "Felcsatolások:|\\fileserver\public"}, Rows())
     End Sub

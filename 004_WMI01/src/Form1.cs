@@ -54,7 +54,7 @@ namespace WMI_01
             {
                 memory += Conversions.ToDouble(objitem.Capacity) / 1048576;
             }
-            TextBox5.Text = Strings.Left(Conversions.ToString(memory + 1), 4) + " MB";
+            TextBox5.Text = Conversions.ToString(Conversion.Int(memory + 1)) + " MB";
             foreach (dynamic objitem in Query("Win32_DiskDrive"))
             {
                 ListBox2.Items.Add(Gigabytes(objitem.Size));

@@ -79,36 +79,36 @@ namespace WindowsApplication1
 
 		private void Button1_Click(object sender, EventArgs e)
 		{
-			string text = "cmd /k c:\\ext\\rsh.exe ";
-			string text3 = " -l root ";
-			string text5 = "vnc ";
-			string text6 = "x11vnc -auth /var/lib/gdm/:";
-			string text7 = ".Xauth -display :";
-			string text8 = TextBox1.Text;
-			string text9 = TextBox2.Text;
-			string text10 = My.MySettingsProperty.Settings.Server;
+			string rshCommand = "cmd /k c:\\ext\\rsh.exe ";
+			string rootLogin = " -l root ";
+			string vncCommand = "vnc ";
+			string x11vncAuth = "x11vnc -auth /var/lib/gdm/:";
+			string xauthDisplay = ".Xauth -display :";
+			string display = TextBox1.Text;
+			string macAddress = TextBox2.Text;
+			string server = My.MySettingsProperty.Settings.Server;
 			// Both values are pasted into a shell command line, so anything other than letters,
 			// digits, ':' and '.' aborts the click silently. Empty input passes.
-			if (!IsSafeArgument(text8) || !IsSafeArgument(text9))
+			if (!IsSafeArgument(display) || !IsSafeArgument(macAddress))
 			{
 				return;
 			}
 			// An empty display field selects the hardware-address path, even if that field is
 			// empty too.
-			if (Operators.CompareString(text8, "", false) == 0)
+			if (Operators.CompareString(display, "", false) == 0)
 			{
-				Interaction.Shell(text + text10 + text3 + text5 + text9, AppWinStyle.MinimizedFocus, false, -1);
+				Interaction.Shell(rshCommand + server + rootLogin + vncCommand + macAddress, AppWinStyle.MinimizedFocus, false, -1);
 				
                 // A busy count used as the delay before starting the viewer. It runs about a
                 // billion increments and stops at 1000000001, well under int.MaxValue, so the
                 // checked add never overflows.
-                int num = 1;
+                int delay = 1;
 				do
 				{
-					num = checked(num + 1);
+					delay = checked(delay + 1);
 				}
-				while (num <= 1000000000);
-				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe " + text10, AppWinStyle.MinimizedFocus, false, -1);
+				while (delay <= 1000000000);
+				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe " + server, AppWinStyle.MinimizedFocus, false, -1);
 			}
 			else
 			{
@@ -116,21 +116,21 @@ namespace WindowsApplication1
 				// -display :3".
 				Interaction.Shell(string.Concat(new string[]
 				{
-					text,
-					text10,
-					text3,
-					text6,
-					text8,
-					text7,
-                    text8
+					rshCommand,
+					server,
+					rootLogin,
+					x11vncAuth,
+					display,
+					xauthDisplay,
+                    display
 				}), AppWinStyle.Hide, false, -1);
-				int num2 = 1;
+				int delay = 1;
 				do
 				{
-					num2 = checked(num2 + 1);
+					delay = checked(delay + 1);
 				}
-				while (num2 <= 1000000000);
-				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe " + text10, AppWinStyle.MinimizedFocus, false, -1);
+				while (delay <= 1000000000);
+				Interaction.Shell("C:\\Program Files\\UltraVNC\\vncviewer.exe " + server, AppWinStyle.MinimizedFocus, false, -1);
 			}
 		}
 

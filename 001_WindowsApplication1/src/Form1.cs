@@ -13,32 +13,27 @@ namespace WindowsApplication1
 	[DebuggerNonUserCode()]
 	private static void __ENCAddToList(object value)
 	{
-		System.Collections.Generic.List<System.WeakReference> obj = __ENCList;
-		int num = default(int);
-		lock (obj)
+		lock (__ENCList)
 		{
 			// Compacts only when the list is full. Live references keep their order, and capacity
 			// is trimmed to the live count.
 			if (__ENCList.Count == __ENCList.Capacity)
 			{
-				num = 0;
-				int num2 = 0;
-				int num3 = __ENCList.Count - 1;
-				int num4 = num2;
-				while (num4 <= num3)
+				int newIndex = 0;
+				int index = 0;
+				while (index <= __ENCList.Count - 1)
 				{
-					WeakReference weakReference = __ENCList[num4];
-					if (weakReference.IsAlive)
+					if (__ENCList[index].IsAlive)
 					{
-						if (num4 != num)
+						if (index != newIndex)
 						{
-							__ENCList[num] = __ENCList[num4];
+							__ENCList[newIndex] = __ENCList[index];
 						}
-						num++;
+						newIndex++;
 					}
-					checked { num4++; }
+					checked { index++; }
 				}
-				__ENCList.RemoveRange(num, __ENCList.Count - num);
+				__ENCList.RemoveRange(newIndex, __ENCList.Count - newIndex);
 				__ENCList.Capacity = __ENCList.Count;
 			}
 			__ENCList.Add(new WeakReference(RuntimeHelpers.GetObjectValue(value)));

@@ -13,7 +13,7 @@ namespace WindowsService1
     {
         private IContainer components;
 
-        public static IPHostEntry h = Dns.GetHostByName(Dns.GetHostName());
+        public static IPHostEntry hostEntry = Dns.GetHostByName(Dns.GetHostName());
 
         private static readonly ManualResetEvent stopping = new ManualResetEvent(false);
 
@@ -71,11 +71,11 @@ namespace WindowsService1
 
         public static void ScheduledTask()
         {
-            string myAddress, myName, myOS, myMerged;
+            string myAddress, myOSLine, myOS, myMerged;
             myOS = Environment.OSVersion.Version.ToString();
-            myAddress = h.AddressList.GetValue(0).ToString() + "\t";
-            myName = myOS + "\r\n";
-            myMerged = myAddress + myName;
+            myAddress = hostEntry.AddressList.GetValue(0).ToString() + "\t";
+            myOSLine = myOS + "\r\n";
+            myMerged = myAddress + myOSLine;
             Microsoft.VisualBasic.FileIO.FileSystem.WriteAllText("e:\\0\\ip.txt", myMerged, true);
         }
 

@@ -101,12 +101,9 @@ namespace WindowsService1
 			this.InitializeComponent();
 		}
 
-		[MethodImpl(MethodImplOptions.NoInlining | MethodImplOptions.NoOptimization)]
 		private void ServiceProcessInstaller1_AfterInstall(object sender, InstallEventArgs e)
 		{
-			ServiceInstaller installer = ServiceInstaller1;
-			ServiceStartMode startMode = installer.StartType;
-			installer.StartType = startMode;
+			ServiceInstaller1.StartType = ServiceInstaller1.StartType;
 		}
 	}
 }

@@ -74,8 +74,8 @@ Public Class Form1
         Dim ver = ""
         Dim MemSpeed = ""
         Dim MemType = ""
-        Dim SharenName = ""
-        Dim SharenPath = ""
+        Dim ShareCaption = ""
+        Dim SharePath = ""
         Dim NetCard = ""
         Dim MACAddr = ""
         Dim CDrom = ""
@@ -238,9 +238,9 @@ Public Class Form1
         colSwbemObjectSet = objSWbemServices.ExecQuery("Select * From Win32_share")
         For Each objitem In colSwbemObjectSet
             lSingleItem = ListView1.Items.Add("Megosztások:")
-            SharenName = objitem.caption
-            SharenPath = objitem.path
-            lSingleItem.SubItems.Add("Megosztási név: " & SharenName & "   Helye:" & SharenPath)
+            ShareCaption = objitem.caption
+            SharePath = objitem.path
+            lSingleItem.SubItems.Add("Megosztási név: " & ShareCaption & "   Helye:" & SharePath)
         Next
 
         lSingleItem = ListView1.Items.Add("")
